@@ -1,14 +1,6 @@
-Imports System.Windows.Forms
 Imports Xunit
 
 Public Class LevelTests
-
-    Private Shared Sub PumpUntil(ByVal done As Func(Of Boolean))
-        Dim limit As DateTime = DateTime.Now.AddSeconds(10)
-        Do Until done() OrElse DateTime.Now > limit
-            Application.DoEvents()
-        Loop
-    End Sub
 
     <Fact>
     Public Sub StartOpensForm2WhoseRoundsJumpAtTheChosenLevelAndCountHits()
