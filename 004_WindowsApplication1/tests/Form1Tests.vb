@@ -16,15 +16,7 @@ Public Class Form1Tests
             game.Butpress.PerformClick()
             Assert.Equal("the hatis = 2", game.lblhatis.Text)
 
-            Dim before As Drawing.Point = game.Butpress.Location
-            game.Timer1.Interval = 20
-            PumpUntil(Function() game.Butpress.Location <> before)
-            Assert.NotEqual(before, game.Butpress.Location)
-
-            game.Timer2.Interval = 20
-            PumpUntil(Function() game.Butstart.Enabled)
-            Assert.True(game.Butstart.Enabled)
-            Assert.False(game.Butpress.Enabled)
+            AssertJumpsThenEnds(game.Butpress, game.Butstart, game.Timer1, game.Timer2)
 
             game.Butstart.PerformClick()
             Assert.Equal("the hatis = ", game.lblhatis.Text)

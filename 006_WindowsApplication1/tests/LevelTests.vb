@@ -19,15 +19,7 @@ Public Class LevelTests
             game.Butpress.PerformClick()
             Assert.Equal("Number of hits = 1 ", game.lblhits.Text)
 
-            Dim before As Drawing.Point = game.Butpress.Location
-            game.Timer1.Interval = 20
-            PumpUntil(Function() game.Butpress.Location <> before)
-            Assert.NotEqual(before, game.Butpress.Location)
-
-            game.Timer2.Interval = 20
-            PumpUntil(Function() game.Butstart.Enabled)
-            Assert.True(game.Butstart.Enabled)
-            Assert.False(game.Butpress.Enabled)
+            AssertJumpsThenEnds(game.Butpress, game.Butstart, game.Timer1, game.Timer2)
 
             levels.RadioButton2.Checked = True
             game.Butstart.PerformClick()
