@@ -2,8 +2,8 @@ Public Class Form1
     Dim hatis As Integer = 0
 
     Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Timer1.Enabled = True
-        Timer2.Enabled = True
+        Timer1.Enabled = False
+        Timer2.Enabled = False
         Butpress.Enabled = False
     End Sub
 

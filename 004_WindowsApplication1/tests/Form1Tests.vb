@@ -6,6 +6,7 @@ Public Class Form1Tests
     Public Sub StartBeginsARoundWhosePressesCountUntilTimer2EndsIt()
         Using game As New Form1()
             game.Show()
+            Assert.False(game.Timer1.Enabled Or game.Timer2.Enabled)
             game.Butstart.PerformClick()
             Assert.Equal("the hatis = ", game.lblhatis.Text)
             Assert.True(game.Butpress.Enabled)
