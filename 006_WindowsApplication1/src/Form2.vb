@@ -17,6 +17,8 @@ Public Class Form2
         Else
             Timer1.Interval = 1000
         End If
+        hits = 0
+        lblhits.Text = Format(hits, "Number of hits = # ")
         Timer1.Enabled = True
         Timer2.Enabled = True
         Butpress.Enabled = True

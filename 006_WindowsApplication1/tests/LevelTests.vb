@@ -24,6 +24,8 @@ Public Class LevelTests
             levels.RadioButton2.Checked = True
             game.Butstart.PerformClick()
             Assert.Equal(1000, game.Timer1.Interval)
+            game.Butpress.PerformClick()
+            Assert.Equal("Number of hits = 1 ", game.lblhits.Text)
         Finally
             game.Close()
             levels.Close()
