@@ -20,24 +20,24 @@ Partial Class Form1
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container
-        Me.lblhatis = New System.Windows.Forms.Label
+        Me.lblhits = New System.Windows.Forms.Label
         Me.Butstart = New System.Windows.Forms.Button
         Me.Butpress = New System.Windows.Forms.Button
         Me.Timer1 = New System.Windows.Forms.Timer(Me.components)
         Me.Timer2 = New System.Windows.Forms.Timer(Me.components)
         Me.SuspendLayout()
         '
-        'lblhatis
+        'lblhits
         '
-        Me.lblhatis.AutoSize = True
-        Me.lblhatis.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.lblhatis.Font = New System.Drawing.Font("Tahoma", 10.0!, System.Drawing.FontStyle.Bold)
-        Me.lblhatis.Location = New System.Drawing.Point(12, 250)
-        Me.lblhatis.Name = "lblhatis"
-        Me.lblhatis.Size = New System.Drawing.Size(110, 19)
-        Me.lblhatis.TabIndex = 0
-        Me.lblhatis.Text = "                         "
-        Me.lblhatis.TextAlign = System.Drawing.ContentAlignment.TopRight
+        Me.lblhits.AutoSize = True
+        Me.lblhits.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.lblhits.Font = New System.Drawing.Font("Tahoma", 10.0!, System.Drawing.FontStyle.Bold)
+        Me.lblhits.Location = New System.Drawing.Point(12, 250)
+        Me.lblhits.Name = "lblhits"
+        Me.lblhits.Size = New System.Drawing.Size(110, 19)
+        Me.lblhits.TabIndex = 0
+        Me.lblhits.Text = "                         "
+        Me.lblhits.TextAlign = System.Drawing.ContentAlignment.TopRight
         '
         'Butstart
         '
@@ -72,14 +72,14 @@ Partial Class Form1
         Me.ClientSize = New System.Drawing.Size(309, 278)
         Me.Controls.Add(Me.Butpress)
         Me.Controls.Add(Me.Butstart)
-        Me.Controls.Add(Me.lblhatis)
+        Me.Controls.Add(Me.lblhits)
         Me.Name = "Form1"
         Me.Text = "Game"
         Me.ResumeLayout(False)
         Me.PerformLayout()
 
     End Sub
-    Friend WithEvents lblhatis As System.Windows.Forms.Label
+    Friend WithEvents lblhits As System.Windows.Forms.Label
     Friend WithEvents Butstart As System.Windows.Forms.Button
     Friend WithEvents Butpress As System.Windows.Forms.Button
     Friend WithEvents Timer1 As System.Windows.Forms.Timer

@@ -1,5 +1,5 @@
 Public Class Form1
-    Dim hatis As Integer = 0
+    Dim hits As Integer = 0
 
     Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Timer1.Enabled = False
@@ -8,15 +8,15 @@ Public Class Form1
     End Sub
 
     Private Sub Butpress_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Butpress.Click
-        hatis = hatis + 1
-        lblhatis.Text = Format(hatis, "the hatis = #")
+        hits = hits + 1
+        lblhits.Text = Format(hits, "the hatis = #")
     End Sub
 
     Private Sub Butstart_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Butstart.Click
         ' Seeds Rnd from the system timer so each round's jump positions differ.
         Randomize()
-        hatis = 0
-        lblhatis.Text = Format(hatis, "the hatis = #")
+        hits = 0
+        lblhits.Text = Format(hits, "the hatis = #")
         Timer1.Enabled = True
         ' Restarts the 15-second round; Timer2_Tick disables Timer2, so it fires once per round.
         Timer2.Enabled = True

@@ -8,19 +8,19 @@ Public Class Form1Tests
             game.Show()
             Assert.False(game.Timer1.Enabled Or game.Timer2.Enabled)
             game.Butstart.PerformClick()
-            Assert.Equal("the hatis = ", game.lblhatis.Text)
+            Assert.Equal("the hatis = ", game.lblhits.Text)
             Assert.True(game.Butpress.Enabled)
             Assert.False(game.Butstart.Enabled)
             Assert.Equal(2000, game.Timer1.Interval)
 
             game.Butpress.PerformClick()
             game.Butpress.PerformClick()
-            Assert.Equal("the hatis = 2", game.lblhatis.Text)
+            Assert.Equal("the hatis = 2", game.lblhits.Text)
 
             AssertJumpsThenEnds(game.Butpress, game.Butstart, game.Timer1, game.Timer2)
 
             game.Butstart.PerformClick()
-            Assert.Equal("the hatis = ", game.lblhatis.Text)
+            Assert.Equal("the hatis = ", game.lblhits.Text)
         End Using
     End Sub
 End Class
