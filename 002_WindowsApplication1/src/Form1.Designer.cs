@@ -1,4 +1,3 @@
-using Microsoft.VisualBasic.CompilerServices;
 using System.ComponentModel;
 using System.Diagnostics;
 using System.Drawing;
@@ -69,7 +68,7 @@ namespace WindowsApplication1
             // Label1
             // 
             Label1.AutoSize = true;
-            Label1.Font = new Font("Arial", 12f, FontStyle.Bold, GraphicsUnit.Point, Conversions.ToByte("0"));
+            Label1.Font = new Font("Arial", 12f, FontStyle.Bold, GraphicsUnit.Point, 0);
             Label1.Location = new Point(241, 21);
             Label1.Name = "Label1";
             Label1.Size = new Size(63, 19);
@@ -79,7 +78,7 @@ namespace WindowsApplication1
             // Label2
             // 
             Label2.AutoSize = true;
-            Label2.Font = new Font("Arial", 12f, FontStyle.Bold, GraphicsUnit.Point, Conversions.ToByte("0"));
+            Label2.Font = new Font("Arial", 12f, FontStyle.Bold, GraphicsUnit.Point, 0);
             Label2.Location = new Point(241, 59);
             Label2.Name = "Label2";
             Label2.Size = new Size(66, 19);
@@ -89,7 +88,7 @@ namespace WindowsApplication1
             // Label3
             // 
             Label3.AutoSize = true;
-            Label3.Font = new Font("Arial", 12f, FontStyle.Bold, GraphicsUnit.Point, Conversions.ToByte("0"));
+            Label3.Font = new Font("Arial", 12f, FontStyle.Bold, GraphicsUnit.Point, 0);
             Label3.Location = new Point(264, 108);
             Label3.Name = "Label3";
             Label3.Size = new Size(38, 19);
@@ -98,7 +97,7 @@ namespace WindowsApplication1
             // 
             // Txtnum1
             // 
-            Txtnum1.Font = new Font("Arial", 9.75f, FontStyle.Bold, GraphicsUnit.Point, Conversions.ToByte("0"));
+            Txtnum1.Font = new Font("Arial", 9.75f, FontStyle.Bold, GraphicsUnit.Point, 0);
             Txtnum1.Location = new Point(51, 20);
             Txtnum1.Name = "Txtnum1";
             Txtnum1.Size = new Size(178, 22);
@@ -107,7 +106,7 @@ namespace WindowsApplication1
             // 
             // Txtnum2
             // 
-            Txtnum2.Font = new Font("Arial", 9.75f, FontStyle.Bold, GraphicsUnit.Point, Conversions.ToByte("0"));
+            Txtnum2.Font = new Font("Arial", 9.75f, FontStyle.Bold, GraphicsUnit.Point, 0);
             Txtnum2.Location = new Point(51, 58);
             Txtnum2.Name = "Txtnum2";
             Txtnum2.Size = new Size(178, 22);
@@ -116,7 +115,7 @@ namespace WindowsApplication1
             // 
             // Txtresult
             // 
-            Txtresult.Font = new Font("Arial", 9.75f, FontStyle.Bold, GraphicsUnit.Point, Conversions.ToByte("0"));
+            Txtresult.Font = new Font("Arial", 9.75f, FontStyle.Bold, GraphicsUnit.Point, 0);
             Txtresult.Location = new Point(51, 107);
             Txtresult.Name = "Txtresult";
             Txtresult.Size = new Size(178, 22);
