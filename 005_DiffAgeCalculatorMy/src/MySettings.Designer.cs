@@ -23,8 +23,7 @@ namespace Diff_Age_Calculator.My {
                     global::System.Threading.Monitor.Enter(addedHandlerLockObject);
                     try {
                         if ((addedHandler == false)) {
-                            Microsoft.VisualBasic.ApplicationServices.WindowsFormsApplicationBase application = global::Diff_Age_Calculator.My.MyProject.Application;
-                            application.Shutdown += new Microsoft.VisualBasic.ApplicationServices.ShutdownEventHandler(MySettings.AutoSaveSettings);
+                            global::Diff_Age_Calculator.My.MyProject.Application.Shutdown += new Microsoft.VisualBasic.ApplicationServices.ShutdownEventHandler(MySettings.AutoSaveSettings);
                             addedHandler = true;
                         }
                     } finally {
